@@ -58,8 +58,9 @@ Public Class Form1Tests
         ' Mono starts a program named like the address from PATH: it stands in for the default browser.
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Dim browser = Path.Combine(folder, "http:", "downloads-blog.example")
+        Dim started = Path.Combine(folder, "started")
         Directory.CreateDirectory(Path.GetDirectoryName(browser))
-        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "touch """ & folder & "/started""" & vbLf)
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "touch """ & started & """" & vbLf)
         Process.Start("chmod", "+x " & browser).WaitForExit()
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
@@ -69,10 +70,10 @@ Public Class Form1Tests
                 MenuItem(form, "HakkındaToolStripMenuItem", "AnaSayfaToolStripMenuItem").PerformClick()
             End Using
             Dim waited = Stopwatch.StartNew()
-            Do Until File.Exists(Path.Combine(folder, "started")) OrElse waited.ElapsedMilliseconds > 10000
+            Do Until File.Exists(started) OrElse waited.ElapsedMilliseconds > 10000
                 Threading.Thread.Sleep(100)
             Loop
-            Assert.True(File.Exists(Path.Combine(folder, "started")), "the browser was not started")
+            Assert.True(File.Exists(started), "the browser was not started")
         Finally
             Environment.SetEnvironmentVariable("PATH", oldPath)
             Directory.Delete(folder, True)
